@@ -1,0 +1,41 @@
+Public Class Form1
+    Public Property point As Integer
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' Hiding keeps this form and its score labels alive while the round runs.
+        Me.Hide()
+        A.Show()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Hide()
+        average.Show()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Me.Hide()
+        Hard.Show()
+
+
+    End Sub
+
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ' Integer.Parse throws while a label still shows its designer text "SCORE", so every round
+        ' must write a number into its label before this runs.
+        Dim number As Integer = Integer.Parse(ScoreLabel1.Text)
+        Dim number2 As Integer = Integer.Parse(ScoreLabel2.Text)
+        Dim number3 As Integer = Integer.Parse(ScoreLabel3.Text)
+
+        Dim total As Integer = number + number2 + number3
+        ' Each click appends another total.
+        ListBox1.Items.Add(total)
+    End Sub
+
+    Private Sub pt2_Click(sender As Object, e As EventArgs) Handles ScoreLabel2.Click
+
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+
+    End Sub
+End Class
