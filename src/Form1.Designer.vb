@@ -123,6 +123,7 @@ Partial Class Form1
         '
         'ListBox1
         '
+        Me.ListBox1.BackColor = System.Drawing.SystemColors.Window
         Me.ListBox1.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ListBox1.ForeColor = System.Drawing.SystemColors.WindowText
         Me.ListBox1.FormattingEnabled = True
@@ -130,7 +131,7 @@ Partial Class Form1
         Me.ListBox1.Location = New System.Drawing.Point(267, 271)
         Me.ListBox1.Margin = New System.Windows.Forms.Padding(4)
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(76, 32)
+        Me.ListBox1.Size = New System.Drawing.Size(76, 40)
         Me.ListBox1.TabIndex = 7
         '
         'Form1

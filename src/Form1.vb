@@ -3,7 +3,7 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Hiding keeps this form and its score labels alive while the round runs.
         Me.Hide()
-        A.Show()
+        QuizForm.Show()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

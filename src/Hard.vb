@@ -169,7 +169,7 @@ Public Class Hard
         Form1.Button3.Enabled = False
         ' The Integer score is converted implicitly to its decimal text, so a score of 15 shows as
         ' "15".
-        Form1.pt3.Text = Score
+        Form1.ScoreLabel3.Text = Score
         Form1.Show()
     End Sub
 

@@ -214,7 +214,7 @@ Public Class QuizForm
         ' Disables the main menu's button for this level so it cannot be clicked again.
         Form1.Button1.Enabled = False
         ' Score is an Integer and VB converts it to text here, so 3 correct answers shows "3".
-        Form1.pt.Text = Score
+        Form1.ScoreLabel1.Text = Score
         Form1.Show()
     End Sub
 End Class
