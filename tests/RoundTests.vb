@@ -25,10 +25,9 @@ Public Class RoundTests
     End Property
 
     ''' <summary>
-    ''' Clicks a menu button, then each of the round's buttons in order.
+    ''' Clicks each button in order, as a user does: a menu button, then the round's buttons.
     ''' </summary>
-    Private Shared Sub Play(menuButton As Button, ParamArray clicks As Button())
-        menuButton.PerformClick()
+    Private Shared Sub Play(ParamArray clicks As Button())
         For Each button In clicks
             button.PerformClick()
         Next
@@ -77,8 +76,7 @@ Public Class RoundTests
         Play(Menu.Button1, easy.Ab, easy.Bb, easy.Cb, easy.Db, easy.Ab, easy.Bt)
         Play(Menu.Button2, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.DoneButton)
         Play(Menu.Button3, hard.ButtonD, hard.ButtonD, hard.ButtonD, hard.ButtonD, hard.ButtonD, hard.DoneButton)
-        Menu.Button4.PerformClick()
-        Menu.Button4.PerformClick()
+        Play(Menu.Button4, Menu.Button4)
         ' 5 + 3 + 5, appended once per click.
         Assert.Equal({13, 13}, Menu.ListBox1.Items.Cast(Of Integer)())
     End Sub
@@ -95,7 +93,7 @@ Public Class RoundTests
         Assert.False(easy.Bt.Visible)
         Play(easy.Ab, easy.Ab, easy.Bb, easy.Cb, easy.Db)
         Assert.Equal("Finished", easy.Label1.Text)
-        easy.Bt.PerformClick()
+        Play(easy.Bt)
         Play(Menu.Button2, medium.ButtonA, medium.ButtonB, medium.ButtonC, medium.ButtonD, medium.ButtonA,
              medium.ButtonA, medium.ButtonB, medium.ButtonC, medium.ButtonD, medium.DoneButton)
         Play(Menu.Button3, hard.ButtonA, hard.ButtonB, hard.ButtonC, hard.ButtonD, hard.ButtonA,
