@@ -20,11 +20,10 @@ Public Class Form1
 
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        ' Integer.Parse throws while a label still shows its designer text "SCORE", so every round
-        ' must write a number into its label before this runs.
-        Dim number As Integer = Integer.Parse(ScoreLabel1.Text)
-        Dim number2 As Integer = Integer.Parse(ScoreLabel2.Text)
-        Dim number3 As Integer = Integer.Parse(ScoreLabel3.Text)
+        ' A round not played yet still shows its designer text "SCORE", which Val reads as 0.
+        Dim number As Integer = Val(ScoreLabel1.Text)
+        Dim number2 As Integer = Val(ScoreLabel2.Text)
+        Dim number3 As Integer = Val(ScoreLabel3.Text)
 
         Dim total As Integer = number + number2 + number3
         ' Each click appends another total.

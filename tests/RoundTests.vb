@@ -74,11 +74,13 @@ Public Class RoundTests
         Dim medium = QuizBee.My.Forms.average
         Dim hard = QuizBee.My.Forms.Hard
         Play(Menu.Button1, easy.Ab, easy.Bb, easy.Cb, easy.Db, easy.Ab, easy.Bt)
+        ' MEDIUM and HARD not played yet: their labels still read "SCORE" and count 0.
+        Play(Menu.Button4)
         Play(Menu.Button2, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.DoneButton)
         Play(Menu.Button3, hard.ButtonD, hard.ButtonD, hard.ButtonD, hard.ButtonD, hard.ButtonD, hard.DoneButton)
-        Play(Menu.Button4, Menu.Button4)
-        ' 5 + 3 + 5, appended once per click.
-        Assert.Equal({13, 13}, Menu.ListBox1.Items.Cast(Of Integer)())
+        Play(Menu.Button4)
+        ' 5, then 5 + 3 + 5, appended once per click.
+        Assert.Equal({5, 13}, Menu.ListBox1.Items.Cast(Of Integer)())
     End Sub
 
     ''' <summary>
