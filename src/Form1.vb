@@ -21,16 +21,16 @@ Public Class Form1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' A round not played yet still shows its designer text "SCORE", which Val reads as 0.
-        Dim number As Integer = Val(ScoreLabel1.Text)
-        Dim number2 As Integer = Val(ScoreLabel2.Text)
-        Dim number3 As Integer = Val(ScoreLabel3.Text)
+        Dim easyScore As Integer = Val(ScoreLabel1.Text)
+        Dim mediumScore As Integer = Val(ScoreLabel2.Text)
+        Dim hardScore As Integer = Val(ScoreLabel3.Text)
 
-        Dim total As Integer = number + number2 + number3
+        Dim total As Integer = easyScore + mediumScore + hardScore
         ' Each click appends another total.
         ListBox1.Items.Add(total)
     End Sub
 
-    Private Sub pt2_Click(sender As Object, e As EventArgs) Handles ScoreLabel2.Click
+    Private Sub ScoreLabel2_Click(sender As Object, e As EventArgs) Handles ScoreLabel2.Click
 
     End Sub
 
