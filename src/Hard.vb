@@ -13,7 +13,7 @@ Public Class Hard
     ''' <summary>
     ''' Shows question 1 and hides DONE, so the round can only end by answering all five questions.
     ''' </summary>
-    Private Sub easy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Hard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "1.  Which three framework activities are present in Adaptive Software Development(ASD)?"
         Label2.Text = "A. speculation, collaboration, learning" + vbCrLf + "B. analysis, design, coding" + vbCrLf + "C. requirements gathering, adaptive cycle planning, iterative development" + vbCrLf + "D. all of the mentioned"
         DoneButton.Visible = "False"
@@ -23,7 +23,7 @@ Public Class Hard
     ''' This is the right answer for questions 1 and 5. On any other question it advances without
     ''' points, so every click moves on exactly one question.
     ''' </summary>
-    Private Sub Ab_Click(sender As Object, e As EventArgs) Handles ButtonA.Click
+    Private Sub ButtonA_Click(sender As Object, e As EventArgs) Handles ButtonA.Click
         ' Note the two spaces after "1.". Every copy of this text must keep them.
         If String.Equals(Label1.Text, "1.  Which three framework activities are present in Adaptive Software Development(ASD)?") Then
             Score = Score + 5
@@ -62,7 +62,7 @@ Public Class Hard
     ''' This is the right answer for question 2 only. The branches test distinct texts, so their
     ''' order does not matter.
     ''' </summary>
-    Private Sub Bb_Click(sender As Object, e As EventArgs) Handles ButtonB.Click
+    Private Sub ButtonB_Click(sender As Object, e As EventArgs) Handles ButtonB.Click
         If String.Equals(Label1.Text, "2. How many phases are there in Scrum ?") Then
             Score = Score + 5
             Label1.Text = "3. Which of the following does not apply to agility to a software process?"
@@ -96,7 +96,7 @@ Public Class Hard
     ''' <summary>
     ''' This is the right answer for question 3 only.
     ''' </summary>
-    Private Sub Cb_Click(sender As Object, e As EventArgs) Handles ButtonC.Click
+    Private Sub ButtonC_Click(sender As Object, e As EventArgs) Handles ButtonC.Click
         If String.Equals(Label1.Text, "3. Which of the following does not apply to agility to a software process?") Then
             Score = Score + 5
             Label1.Text = "4. Agile Software Development is based on?"
@@ -130,7 +130,7 @@ Public Class Hard
     ''' <summary>
     ''' This is the right answer for question 4 only. Question 5 moves to Finished without points.
     ''' </summary>
-    Private Sub Db_Click(sender As Object, e As EventArgs) Handles ButtonD.Click
+    Private Sub ButtonD_Click(sender As Object, e As EventArgs) Handles ButtonD.Click
         If String.Equals(Label1.Text, "4. Agile Software Development is based on?") Then
             Score = Score + 5
             Label1.Text = "5. Which on of the following is not an agile method?"
@@ -164,7 +164,7 @@ Public Class Hard
     ''' <summary>
     ''' Hide rather than Close keeps this instance, and its Score, alive after the round.
     ''' </summary>
-    Private Sub Bt_Click(sender As Object, e As EventArgs) Handles DoneButton.Click
+    Private Sub DoneButton_Click(sender As Object, e As EventArgs) Handles DoneButton.Click
         Hide()
         Form1.Button3.Enabled = False
         ' The Integer score is converted implicitly to its decimal text, so a score of 15 shows as

@@ -24,11 +24,11 @@ Partial Class QuizForm
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Bt = New System.Windows.Forms.Button()
-        Me.Ab = New System.Windows.Forms.Button()
-        Me.Bb = New System.Windows.Forms.Button()
-        Me.Cb = New System.Windows.Forms.Button()
-        Me.Db = New System.Windows.Forms.Button()
+        Me.DoneButton = New System.Windows.Forms.Button()
+        Me.ButtonA = New System.Windows.Forms.Button()
+        Me.ButtonB = New System.Windows.Forms.Button()
+        Me.ButtonC = New System.Windows.Forms.Button()
+        Me.ButtonD = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -47,70 +47,70 @@ Partial Class QuizForm
         Me.Label2.Size = New System.Drawing.Size(0, 17)
         Me.Label2.TabIndex = 5
         '
-        'Bt
+        'DoneButton
         '
-        Me.Bt.BackColor = System.Drawing.Color.SteelBlue
-        Me.Bt.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 16.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Bt.ForeColor = System.Drawing.Color.White
-        Me.Bt.Location = New System.Drawing.Point(465, 159)
-        Me.Bt.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Bt.Name = "Bt"
-        Me.Bt.Size = New System.Drawing.Size(103, 47)
-        Me.Bt.TabIndex = 10
-        Me.Bt.Text = "DONE"
-        Me.Bt.UseVisualStyleBackColor = False
+        Me.DoneButton.BackColor = System.Drawing.Color.SteelBlue
+        Me.DoneButton.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 16.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DoneButton.ForeColor = System.Drawing.Color.White
+        Me.DoneButton.Location = New System.Drawing.Point(465, 159)
+        Me.DoneButton.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.DoneButton.Name = "DoneButton"
+        Me.DoneButton.Size = New System.Drawing.Size(103, 47)
+        Me.DoneButton.TabIndex = 10
+        Me.DoneButton.Text = "DONE"
+        Me.DoneButton.UseVisualStyleBackColor = False
         '
-        'Ab
+        'ButtonA
         '
-        Me.Ab.BackColor = System.Drawing.Color.White
-        Me.Ab.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Ab.ForeColor = System.Drawing.Color.Black
-        Me.Ab.Location = New System.Drawing.Point(12, 152)
-        Me.Ab.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Ab.Name = "Ab"
-        Me.Ab.Size = New System.Drawing.Size(103, 59)
-        Me.Ab.TabIndex = 11
-        Me.Ab.Text = "A"
-        Me.Ab.UseVisualStyleBackColor = False
+        Me.ButtonA.BackColor = System.Drawing.Color.White
+        Me.ButtonA.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonA.ForeColor = System.Drawing.Color.Black
+        Me.ButtonA.Location = New System.Drawing.Point(12, 152)
+        Me.ButtonA.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.ButtonA.Name = "ButtonA"
+        Me.ButtonA.Size = New System.Drawing.Size(103, 59)
+        Me.ButtonA.TabIndex = 11
+        Me.ButtonA.Text = "A"
+        Me.ButtonA.UseVisualStyleBackColor = False
         '
-        'Bb
+        'ButtonB
         '
-        Me.Bb.BackColor = System.Drawing.Color.White
-        Me.Bb.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Bb.ForeColor = System.Drawing.Color.Black
-        Me.Bb.Location = New System.Drawing.Point(121, 152)
-        Me.Bb.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Bb.Name = "Bb"
-        Me.Bb.Size = New System.Drawing.Size(103, 59)
-        Me.Bb.TabIndex = 12
-        Me.Bb.Text = "B"
-        Me.Bb.UseVisualStyleBackColor = False
+        Me.ButtonB.BackColor = System.Drawing.Color.White
+        Me.ButtonB.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonB.ForeColor = System.Drawing.Color.Black
+        Me.ButtonB.Location = New System.Drawing.Point(121, 152)
+        Me.ButtonB.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.ButtonB.Name = "ButtonB"
+        Me.ButtonB.Size = New System.Drawing.Size(103, 59)
+        Me.ButtonB.TabIndex = 12
+        Me.ButtonB.Text = "B"
+        Me.ButtonB.UseVisualStyleBackColor = False
         '
-        'Cb
+        'ButtonC
         '
-        Me.Cb.BackColor = System.Drawing.Color.White
-        Me.Cb.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Cb.ForeColor = System.Drawing.Color.Black
-        Me.Cb.Location = New System.Drawing.Point(230, 152)
-        Me.Cb.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Cb.Name = "Cb"
-        Me.Cb.Size = New System.Drawing.Size(103, 59)
-        Me.Cb.TabIndex = 13
-        Me.Cb.Text = "C"
-        Me.Cb.UseVisualStyleBackColor = False
+        Me.ButtonC.BackColor = System.Drawing.Color.White
+        Me.ButtonC.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonC.ForeColor = System.Drawing.Color.Black
+        Me.ButtonC.Location = New System.Drawing.Point(230, 152)
+        Me.ButtonC.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.ButtonC.Name = "ButtonC"
+        Me.ButtonC.Size = New System.Drawing.Size(103, 59)
+        Me.ButtonC.TabIndex = 13
+        Me.ButtonC.Text = "C"
+        Me.ButtonC.UseVisualStyleBackColor = False
         '
-        'Db
+        'ButtonD
         '
-        Me.Db.BackColor = System.Drawing.Color.White
-        Me.Db.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Db.ForeColor = System.Drawing.Color.Black
-        Me.Db.Location = New System.Drawing.Point(339, 152)
-        Me.Db.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Db.Name = "Db"
-        Me.Db.Size = New System.Drawing.Size(103, 59)
-        Me.Db.TabIndex = 14
-        Me.Db.Text = "D"
-        Me.Db.UseVisualStyleBackColor = False
+        Me.ButtonD.BackColor = System.Drawing.Color.White
+        Me.ButtonD.Font = New System.Drawing.Font("Bahnschrift SemiCondensed", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonD.ForeColor = System.Drawing.Color.Black
+        Me.ButtonD.Location = New System.Drawing.Point(339, 152)
+        Me.ButtonD.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.ButtonD.Name = "ButtonD"
+        Me.ButtonD.Size = New System.Drawing.Size(103, 59)
+        Me.ButtonD.TabIndex = 14
+        Me.ButtonD.Text = "D"
+        Me.ButtonD.UseVisualStyleBackColor = False
         '
         'QuizForm
         '
@@ -119,11 +119,11 @@ Partial Class QuizForm
         Me.BackColor = System.Drawing.Color.Silver
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(580, 223)
-        Me.Controls.Add(Me.Db)
-        Me.Controls.Add(Me.Cb)
-        Me.Controls.Add(Me.Bb)
-        Me.Controls.Add(Me.Ab)
-        Me.Controls.Add(Me.Bt)
+        Me.Controls.Add(Me.ButtonD)
+        Me.Controls.Add(Me.ButtonC)
+        Me.Controls.Add(Me.ButtonB)
+        Me.Controls.Add(Me.ButtonA)
+        Me.Controls.Add(Me.DoneButton)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.DoubleBuffered = True
@@ -137,9 +137,9 @@ Partial Class QuizForm
     End Sub
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
-    Friend WithEvents Bt As Button
-    Friend WithEvents Ab As Button
-    Friend WithEvents Bb As Button
-    Friend WithEvents Cb As Button
-    Friend WithEvents Db As Button
+    Friend WithEvents DoneButton As Button
+    Friend WithEvents ButtonA As Button
+    Friend WithEvents ButtonB As Button
+    Friend WithEvents ButtonC As Button
+    Friend WithEvents ButtonD As Button
 End Class

@@ -7,7 +7,7 @@ Public Class QuizForm
     ''' <summary>
     ''' Shows question 1 when the form loads. The answer handlers take over from there.
     ''' </summary>
-    Private Sub easy_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub QuizForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "1. Identify the disadvantage of Spiral Model.?"
         ' Chr(13) & Chr(10) is a carriage return and line feed, which puts each option on its own
         ' line of the auto-sized label.
@@ -17,13 +17,13 @@ Public Class QuizForm
             "D. Additional Functionality can be added at a later date"
         ' DONE stays hidden until question 5 is answered. VB converts the string "False" to a
         ' Boolean here.
-        Bt.Visible = ("False")
+        DoneButton.Visible = ("False")
     End Sub
     ''' <summary>
     ''' A is the right answer to question 1 and to question 5. Every other question matches here
     ''' only to advance without a point.
     ''' </summary>
-    Private Sub Ab_Click(sender As Object, e As EventArgs) Handles Ab.Click
+    Private Sub ButtonA_Click(sender As Object, e As EventArgs) Handles ButtonA.Click
 
         ' The question shown in Label1 is the quiz's only state, so each branch matches its exact
         ' text. Editing a question here without editing it identically in every handler and in the
@@ -65,7 +65,7 @@ Public Class QuizForm
             Label1.Text = "Finished"
             ' Any letter on question 5 reaches a branch like this one, so DONE appears whether or
             ' not the last answer was right.
-            Bt.Visible = ("True")
+            DoneButton.Visible = ("True")
 
         Else
             Score = Score + 0
@@ -76,7 +76,7 @@ Public Class QuizForm
     ''' <summary>
     ''' B scores only on question 2. The other questions match here only to advance.
     ''' </summary>
-    Private Sub Bb_Click(sender As Object, e As EventArgs) Handles Bb.Click
+    Private Sub ButtonB_Click(sender As Object, e As EventArgs) Handles ButtonB.Click
 
         If String.Equals(Label1.Text, "2. Which one of the following is not a software process quality?") Then
             Score = Score + 1
@@ -110,7 +110,7 @@ Public Class QuizForm
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            Bt.Visible = ("True")
+            DoneButton.Visible = ("True")
 
         Else
             Score = Score + 0
@@ -120,7 +120,7 @@ Public Class QuizForm
     ''' <summary>
     ''' C scores only on question 3. The other questions match here only to advance.
     ''' </summary>
-    Private Sub Cb_Click(sender As Object, e As EventArgs) Handles Cb.Click
+    Private Sub ButtonC_Click(sender As Object, e As EventArgs) Handles ButtonC.Click
 
         If String.Equals(Label1.Text, "3. _____________&_____________ are two kinds of software products.?") Then
             Score = Score + 1
@@ -154,7 +154,7 @@ Public Class QuizForm
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            Bt.Visible = ("True")
+            DoneButton.Visible = ("True")
 
         Else
             Score = Score + 0
@@ -164,7 +164,7 @@ Public Class QuizForm
     ''' <summary>
     ''' D scores only on question 4. The other questions match here only to advance.
     ''' </summary>
-    Private Sub Db_Click(sender As Object, e As EventArgs) Handles Db.Click
+    Private Sub ButtonD_Click(sender As Object, e As EventArgs) Handles ButtonD.Click
 
         If String.Equals(Label1.Text, "4. Purpose of process is to deliver software?") Then
             Score = Score + 1
@@ -198,7 +198,7 @@ Public Class QuizForm
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            Bt.Visible = ("True")
+            DoneButton.Visible = ("True")
 
         Else
             Score = Score + 0
@@ -209,7 +209,7 @@ Public Class QuizForm
     ''' Hides instead of closing, so this form instance and its Score remain after the menu is
     ''' shown.
     ''' </summary>
-    Private Sub Bt_Click(sender As Object, e As EventArgs) Handles Bt.Click
+    Private Sub DoneButton_Click(sender As Object, e As EventArgs) Handles DoneButton.Click
         Me.Hide()
         ' Disables the main menu's button for this level so it cannot be clicked again.
         Form1.Button1.Enabled = False

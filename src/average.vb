@@ -23,7 +23,7 @@ Public Class average
     ''' This is the right answer for questions 1 and 5. On any other question it advances without
     ''' points, so every click moves on exactly one question.
     ''' </summary>
-    Private Sub Ab_Click(sender As Object, e As EventArgs) Handles ButtonA.Click
+    Private Sub ButtonA_Click(sender As Object, e As EventArgs) Handles ButtonA.Click
         If String.Equals(Label1.Text, "1. Which testing checks the smallest units of code, such as one function?") Then
             Score = Score + 3
             Label1.Text = "2. Which model is also called the linear sequential model?"
@@ -61,7 +61,7 @@ Public Class average
     ''' This is the right answer for question 2 only. The branches test distinct texts, so their
     ''' order does not matter.
     ''' </summary>
-    Private Sub Bb_Click(sender As Object, e As EventArgs) Handles ButtonB.Click
+    Private Sub ButtonB_Click(sender As Object, e As EventArgs) Handles ButtonB.Click
         If String.Equals(Label1.Text, "2. Which model is also called the linear sequential model?") Then
             Score = Score + 3
             Label1.Text = "3. Which of the following is a non-functional requirement?"
@@ -95,7 +95,7 @@ Public Class average
     ''' <summary>
     ''' This is the right answer for question 3 only.
     ''' </summary>
-    Private Sub Cb_Click(sender As Object, e As EventArgs) Handles ButtonC.Click
+    Private Sub ButtonC_Click(sender As Object, e As EventArgs) Handles ButtonC.Click
         If String.Equals(Label1.Text, "3. Which of the following is a non-functional requirement?") Then
             Score = Score + 3
             Label1.Text = "4. What does SRS stand for?"
@@ -129,7 +129,7 @@ Public Class average
     ''' <summary>
     ''' This is the right answer for question 4 only. Question 5 moves to Finished without points.
     ''' </summary>
-    Private Sub Db_Click(sender As Object, e As EventArgs) Handles ButtonD.Click
+    Private Sub ButtonD_Click(sender As Object, e As EventArgs) Handles ButtonD.Click
         If String.Equals(Label1.Text, "4. What does SRS stand for?") Then
             Score = Score + 3
             Label1.Text = "5. Which testing checks that a change has not broken what worked before?"
@@ -163,7 +163,7 @@ Public Class average
     ''' <summary>
     ''' Hide rather than Close keeps this instance, and its Score, alive after the round.
     ''' </summary>
-    Private Sub Bt_Click(sender As Object, e As EventArgs) Handles DoneButton.Click
+    Private Sub DoneButton_Click(sender As Object, e As EventArgs) Handles DoneButton.Click
         Hide()
         Form1.Button2.Enabled = False
         ' The Integer score is converted implicitly to its decimal text, so a score of 9 shows as

@@ -48,7 +48,7 @@ Public Class RoundTests
     Public Sub EasyRoundScoresOnePointPerRightAnswerUnderEasy()
         Dim easy = QuizBee.My.Forms.QuizForm
         ' Right on questions 1 to 3, wrong on 4 and 5.
-        Play(Menu.Button1, easy.Ab, easy.Bb, easy.Cb, easy.Ab, easy.Bb, easy.Bt)
+        Play(Menu.Button1, easy.ButtonA, easy.ButtonB, easy.ButtonC, easy.ButtonA, easy.ButtonB, easy.DoneButton)
         AssertBackOnMenu(easy, Menu.Button1, Menu.ScoreLabel1, "3")
     End Sub
 
@@ -73,7 +73,7 @@ Public Class RoundTests
         Dim easy = QuizBee.My.Forms.QuizForm
         Dim medium = QuizBee.My.Forms.average
         Dim hard = QuizBee.My.Forms.Hard
-        Play(Menu.Button1, easy.Ab, easy.Bb, easy.Cb, easy.Db, easy.Ab, easy.Bt)
+        Play(Menu.Button1, easy.ButtonA, easy.ButtonB, easy.ButtonC, easy.ButtonD, easy.ButtonA, easy.DoneButton)
         ' MEDIUM and HARD not played yet: their labels still read "SCORE" and count 0.
         Play(Menu.Button4)
         Play(Menu.Button2, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.ButtonB, medium.DoneButton)
@@ -91,11 +91,11 @@ Public Class RoundTests
         Dim easy = QuizBee.My.Forms.QuizForm
         Dim medium = QuizBee.My.Forms.average
         Dim hard = QuizBee.My.Forms.Hard
-        Play(Menu.Button1, easy.Ab, easy.Bb, easy.Cb, easy.Db)
-        Assert.False(easy.Bt.Visible)
-        Play(easy.Ab, easy.Ab, easy.Bb, easy.Cb, easy.Db)
+        Play(Menu.Button1, easy.ButtonA, easy.ButtonB, easy.ButtonC, easy.ButtonD)
+        Assert.False(easy.DoneButton.Visible)
+        Play(easy.ButtonA, easy.ButtonA, easy.ButtonB, easy.ButtonC, easy.ButtonD)
         Assert.Equal("Finished", easy.Label1.Text)
-        Play(easy.Bt)
+        Play(easy.DoneButton)
         Play(Menu.Button2, medium.ButtonA, medium.ButtonB, medium.ButtonC, medium.ButtonD, medium.ButtonA,
              medium.ButtonA, medium.ButtonB, medium.ButtonC, medium.ButtonD, medium.DoneButton)
         Play(Menu.Button3, hard.ButtonA, hard.ButtonB, hard.ButtonC, hard.ButtonD, hard.ButtonA,
