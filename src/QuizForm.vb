@@ -9,11 +9,10 @@ Public Class QuizForm
     ''' </summary>
     Private Sub QuizForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "1. Identify the disadvantage of Spiral Model.?"
-        ' Chr(13) & Chr(10) is a carriage return and line feed, which puts each option on its own
-        ' line of the auto-sized label.
-        Label2.Text = "A. Doesn’t work well for smaller projects" & Chr(13) & Chr(10) &
-            "B. High amount of risk analysis" & Chr(13) & Chr(10) &
-            "C. Strong approval and documentation control" & Chr(13) & Chr(10) &
+        ' vbCrLf puts each option on its own line of the auto-sized label.
+        Label2.Text = "A. Doesn’t work well for smaller projects" & vbCrLf &
+            "B. High amount of risk analysis" & vbCrLf &
+            "C. Strong approval and documentation control" & vbCrLf &
             "D. Additional Functionality can be added at a later date"
         ' DONE stays hidden until question 5 is answered. VB converts the string "False" to a
         ' Boolean here.
@@ -31,32 +30,32 @@ Public Class QuizForm
         If String.Equals(Label1.Text, "1. Identify the disadvantage of Spiral Model.?") Then
             Score = Score + 1
             Label1.Text = "2. Which one of the following is not a software process quality?"
-            Label2.Text = "A. Productivity" & Chr(13) & Chr(10) &
-            "B. Portability" & Chr(13) & Chr(10) &
-            "C. Timeliness" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Productivity" & vbCrLf &
+            "B. Portability" & vbCrLf &
+            "C. Timeliness" & vbCrLf &
             "D. Visibility"
         ElseIf String.Equals(Label1.Text, "2. Which one of the following is not a software process quality?") Then
             ' A wrong answer still moves to the next question, so every answer is final.
             Score = Score + 0
             Label1.Text = "3. _____________&_____________ are two kinds of software products.?"
-            Label2.Text = "A. CAD, CAM" & Chr(13) & Chr(10) &
-            "B. Firmware, Embedded" & Chr(13) & Chr(10) &
-            "C. Generic, Customised" & Chr(13) & Chr(10) &
+            Label2.Text = "A. CAD, CAM" & vbCrLf &
+            "B. Firmware, Embedded" & vbCrLf &
+            "C. Generic, Customised" & vbCrLf &
             "D. None of the mentioned"
 
         ElseIf String.Equals(Label1.Text, "3. _____________&_____________ are two kinds of software products.?") Then
             Score = Score + 0
             Label1.Text = "4. Purpose of process is to deliver software?"
-            Label2.Text = "A. in time" & Chr(13) & Chr(10) &
-            "B. with acceptable quality" & Chr(13) & Chr(10) &
-            "C. that is cost efficient" & Chr(13) & Chr(10) &
+            Label2.Text = "A. in time" & vbCrLf &
+            "B. with acceptable quality" & vbCrLf &
+            "C. that is cost efficient" & vbCrLf &
             "D. both in time & with acceptable quality"
         ElseIf String.Equals(Label1.Text, "4. Purpose of process is to deliver software?") Then
             Score = Score + 0
             Label1.Text = "5. How is Incremental Model different from Spiral Model?"
-            Label2.Text = "A. Progress can be measured for Incremental Model" & Chr(13) & Chr(10) &
-            "B. Changing requirements can be accommodated in Incremental Model" & Chr(13) & Chr(10) &
-            "C. Users can see the system early in Incremental Model" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Progress can be measured for Incremental Model" & vbCrLf &
+            "B. Changing requirements can be accommodated in Incremental Model" & vbCrLf &
+            "C. Users can see the system early in Incremental Model" & vbCrLf &
             "D. All of the mentioned"
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 1
@@ -81,31 +80,31 @@ Public Class QuizForm
         If String.Equals(Label1.Text, "2. Which one of the following is not a software process quality?") Then
             Score = Score + 1
             Label1.Text = "3. _____________&_____________ are two kinds of software products.?"
-            Label2.Text = "A. CAD, CAM" & Chr(13) & Chr(10) &
-            "B. Firmware, Embedded" & Chr(13) & Chr(10) &
-            "C. Generic, Customised" & Chr(13) & Chr(10) &
+            Label2.Text = "A. CAD, CAM" & vbCrLf &
+            "B. Firmware, Embedded" & vbCrLf &
+            "C. Generic, Customised" & vbCrLf &
             "D. None of the mentioned"
         ElseIf String.Equals(Label1.Text, "1. Identify the disadvantage of Spiral Model.?") Then
             Score = Score + 0
             Label1.Text = "2. Which one of the following is not a software process quality?"
-            Label2.Text = "A. Productivity" & Chr(13) & Chr(10) &
-            "B. Portability" & Chr(13) & Chr(10) &
-            "C. Timeliness" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Productivity" & vbCrLf &
+            "B. Portability" & vbCrLf &
+            "C. Timeliness" & vbCrLf &
             "D. Visibility"
 
         ElseIf String.Equals(Label1.Text, "3. _____________&_____________ are two kinds of software products.?") Then
             Score = Score + 0
             Label1.Text = "4. Purpose of process is to deliver software?"
-            Label2.Text = "A. in time" & Chr(13) & Chr(10) &
-            "B. with acceptable quality" & Chr(13) & Chr(10) &
-            "C. that is cost efficient" & Chr(13) & Chr(10) &
+            Label2.Text = "A. in time" & vbCrLf &
+            "B. with acceptable quality" & vbCrLf &
+            "C. that is cost efficient" & vbCrLf &
             "D. both in time & with acceptable quality"
         ElseIf String.Equals(Label1.Text, "4. Purpose of process is to deliver software?") Then
             Score = Score + 0
             Label1.Text = "5. How is Incremental Model different from Spiral Model?"
-            Label2.Text = "A. Progress can be measured for Incremental Model" & Chr(13) & Chr(10) &
-            "B. Changing requirements can be accommodated in Incremental Model" & Chr(13) & Chr(10) &
-            "C. Users can see the system early in Incremental Model" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Progress can be measured for Incremental Model" & vbCrLf &
+            "B. Changing requirements can be accommodated in Incremental Model" & vbCrLf &
+            "C. Users can see the system early in Incremental Model" & vbCrLf &
             "D. All of the mentioned"
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
@@ -125,31 +124,31 @@ Public Class QuizForm
         If String.Equals(Label1.Text, "3. _____________&_____________ are two kinds of software products.?") Then
             Score = Score + 1
             Label1.Text = "4. Purpose of process is to deliver software?"
-            Label2.Text = "A. in time" & Chr(13) & Chr(10) &
-            "B. with acceptable quality" & Chr(13) & Chr(10) &
-            "C. that is cost efficient" & Chr(13) & Chr(10) &
+            Label2.Text = "A. in time" & vbCrLf &
+            "B. with acceptable quality" & vbCrLf &
+            "C. that is cost efficient" & vbCrLf &
             "D. both in time & with acceptable quality"
         ElseIf String.Equals(Label1.Text, "1. Identify the disadvantage of Spiral Model.?") Then
             Score = Score + 0
             Label1.Text = "2. Which one of the following is not a software process quality?"
-            Label2.Text = "A. Productivity" & Chr(13) & Chr(10) &
-            "B. Portability" & Chr(13) & Chr(10) &
-            "C. Timeliness" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Productivity" & vbCrLf &
+            "B. Portability" & vbCrLf &
+            "C. Timeliness" & vbCrLf &
             "D. Visibility"
         ElseIf String.Equals(Label1.Text, "2. Which one of the following is not a software process quality?") Then
             Score = Score + 0
             Label1.Text = "3. _____________&_____________ are two kinds of software products.?"
-            Label2.Text = "A. CAD, CAM" & Chr(13) & Chr(10) &
-            "B. Firmware, Embedded" & Chr(13) & Chr(10) &
-            "C. Generic, Customised" & Chr(13) & Chr(10) &
+            Label2.Text = "A. CAD, CAM" & vbCrLf &
+            "B. Firmware, Embedded" & vbCrLf &
+            "C. Generic, Customised" & vbCrLf &
             "D. None of the mentioned"
 
         ElseIf String.Equals(Label1.Text, "4. Purpose of process is to deliver software?") Then
             Score = Score + 0
             Label1.Text = "5. How is Incremental Model different from Spiral Model?"
-            Label2.Text = "A. Progress can be measured for Incremental Model" & Chr(13) & Chr(10) &
-            "B. Changing requirements can be accommodated in Incremental Model" & Chr(13) & Chr(10) &
-            "C. Users can see the system early in Incremental Model" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Progress can be measured for Incremental Model" & vbCrLf &
+            "B. Changing requirements can be accommodated in Incremental Model" & vbCrLf &
+            "C. Users can see the system early in Incremental Model" & vbCrLf &
             "D. All of the mentioned"
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
@@ -169,30 +168,30 @@ Public Class QuizForm
         If String.Equals(Label1.Text, "4. Purpose of process is to deliver software?") Then
             Score = Score + 1
             Label1.Text = "5. How is Incremental Model different from Spiral Model?"
-            Label2.Text = "A. Progress can be measured for Incremental Model" & Chr(13) & Chr(10) &
-            "B. Changing requirements can be accommodated in Incremental Model" & Chr(13) & Chr(10) &
-            "C. Users can see the system early in Incremental Model" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Progress can be measured for Incremental Model" & vbCrLf &
+            "B. Changing requirements can be accommodated in Incremental Model" & vbCrLf &
+            "C. Users can see the system early in Incremental Model" & vbCrLf &
             "D. All of the mentioned"
         ElseIf String.Equals(Label1.Text, "1. Identify the disadvantage of Spiral Model.?") Then
             Score = Score + 0
             Label1.Text = "2. Which one of the following is not a software process quality?"
-            Label2.Text = "A. Productivity" & Chr(13) & Chr(10) &
-            "B. Portability" & Chr(13) & Chr(10) &
-            "C. Timeliness" & Chr(13) & Chr(10) &
+            Label2.Text = "A. Productivity" & vbCrLf &
+            "B. Portability" & vbCrLf &
+            "C. Timeliness" & vbCrLf &
             "D. Visibility"
         ElseIf String.Equals(Label1.Text, "3. _____________&_____________ are two kinds of software products.?") Then
             Score = Score + 0
             Label1.Text = "4. Purpose of process is to deliver software?"
-            Label2.Text = "A. in time" & Chr(13) & Chr(10) &
-            "B. with acceptable quality" & Chr(13) & Chr(10) &
-            "C. that is cost efficient" & Chr(13) & Chr(10) &
+            Label2.Text = "A. in time" & vbCrLf &
+            "B. with acceptable quality" & vbCrLf &
+            "C. that is cost efficient" & vbCrLf &
             "D. both in time & with acceptable quality"
         ElseIf String.Equals(Label1.Text, "2. Which one of the following is not a software process quality?") Then
             Score = Score + 0
             Label1.Text = "3. _____________&_____________ are two kinds of software products.?"
-            Label2.Text = "A. CAD, CAM" & Chr(13) & Chr(10) &
-            "B. Firmware, Embedded" & Chr(13) & Chr(10) &
-            "C. Generic, Customised" & Chr(13) & Chr(10) &
+            Label2.Text = "A. CAD, CAM" & vbCrLf &
+            "B. Firmware, Embedded" & vbCrLf &
+            "C. Generic, Customised" & vbCrLf &
             "D. None of the mentioned"
 
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
