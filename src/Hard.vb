@@ -16,7 +16,7 @@ Public Class Hard
     Private Sub Hard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "1.  Which three framework activities are present in Adaptive Software Development(ASD)?"
         Label2.Text = "A. speculation, collaboration, learning" + vbCrLf + "B. analysis, design, coding" + vbCrLf + "C. requirements gathering, adaptive cycle planning, iterative development" + vbCrLf + "D. all of the mentioned"
-        DoneButton.Visible = "False"
+        DoneButton.Visible = False
     End Sub
 
     ''' <summary>
@@ -50,7 +50,7 @@ Public Class Hard
             ' answer fall to the Else branch and change nothing.
             Score = Score + 5
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             ' Reached only after "Finished", or when Label1 holds text that matches no question.
             Score = Score + 0
@@ -86,7 +86,7 @@ Public Class Hard
         ElseIf String.Equals(Label1.Text, "5. Which on of the following is not an agile method?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             Score = Score + 0
         End If
@@ -120,7 +120,7 @@ Public Class Hard
         ElseIf String.Equals(Label1.Text, "5. Which on of the following is not an agile method?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             Score = Score + 0
         End If
@@ -154,7 +154,7 @@ Public Class Hard
         ElseIf String.Equals(Label1.Text, "5. Which on of the following is not an agile method?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             Score = Score + 0
         End If

@@ -14,9 +14,8 @@ Public Class QuizForm
             "B. High amount of risk analysis" & vbCrLf &
             "C. Strong approval and documentation control" & vbCrLf &
             "D. Additional Functionality can be added at a later date"
-        ' DONE stays hidden until question 5 is answered. VB converts the string "False" to a
-        ' Boolean here.
-        DoneButton.Visible = ("False")
+        ' DONE stays hidden until question 5 is answered.
+        DoneButton.Visible = False
     End Sub
     ''' <summary>
     ''' A is the right answer to question 1 and to question 5. Every other question matches here
@@ -64,7 +63,7 @@ Public Class QuizForm
             Label1.Text = "Finished"
             ' Any letter on question 5 reaches a branch like this one, so DONE appears whether or
             ' not the last answer was right.
-            DoneButton.Visible = ("True")
+            DoneButton.Visible = True
 
         Else
             Score = Score + 0
@@ -109,7 +108,7 @@ Public Class QuizForm
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = ("True")
+            DoneButton.Visible = True
 
         Else
             Score = Score + 0
@@ -153,7 +152,7 @@ Public Class QuizForm
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = ("True")
+            DoneButton.Visible = True
 
         Else
             Score = Score + 0
@@ -197,7 +196,7 @@ Public Class QuizForm
         ElseIf String.Equals(Label1.Text, "5. How is Incremental Model different from Spiral Model?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = ("True")
+            DoneButton.Visible = True
 
         Else
             Score = Score + 0

@@ -16,7 +16,7 @@ Public Class average
     Private Sub average_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label1.Text = "1. Which testing checks the smallest units of code, such as one function?"
         Label2.Text = "A. Unit testing" + vbCrLf + "B. System testing" + vbCrLf + "C. Acceptance testing" + vbCrLf + "D. Beta testing"
-        DoneButton.Visible = "False"
+        DoneButton.Visible = False
     End Sub
 
     ''' <summary>
@@ -49,7 +49,7 @@ Public Class average
             ' answer fall to the Else branch and change nothing.
             Score = Score + 3
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             ' Reached only after "Finished", or when Label1 holds text that matches no question.
             Score = Score + 0
@@ -85,7 +85,7 @@ Public Class average
         ElseIf String.Equals(Label1.Text, "5. Which testing checks that a change has not broken what worked before?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             Score = Score + 0
         End If
@@ -119,7 +119,7 @@ Public Class average
         ElseIf String.Equals(Label1.Text, "5. Which testing checks that a change has not broken what worked before?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             Score = Score + 0
         End If
@@ -153,7 +153,7 @@ Public Class average
         ElseIf String.Equals(Label1.Text, "5. Which testing checks that a change has not broken what worked before?") Then
             Score = Score + 0
             Label1.Text = "Finished"
-            DoneButton.Visible = "True"
+            DoneButton.Visible = True
         Else
             Score = Score + 0
         End If
